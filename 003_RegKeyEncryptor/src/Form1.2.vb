@@ -1,0 +1,13 @@
+Option Strict On
+
+Imports System.Windows.Forms.Cursor
+Imports System.ComponentModel
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+#Region " Windows Form Designer generated code "
+
+#End Region
+
+End Class
