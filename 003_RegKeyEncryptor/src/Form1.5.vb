@@ -712,7 +712,7 @@ Partial Public Class Form1
     Private Sub cboMethEnabled_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboMethEnabled.GotFocus
         ssLabel.Text = "MethCheck enabled?"
     End Sub
-    Private Sub cboPinPad_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboPinPad_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboPinPad.GotFocus
         ssLabel.Text = "Select PIN Pad."
     End Sub
     Private Sub cboPMSAcct_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboPMSAcct.GotFocus
@@ -739,10 +739,10 @@ Partial Public Class Form1
     Private Sub cboShowSubRx_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboShowSubRx.GotFocus
         ssLabel.Text = "Display unsold Rx's for sub-accounts?"
     End Sub
-    Private Sub cboSigCapTimeout_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboSigCapTimeout_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboSigCapTimeout.GotFocus
         ssLabel.Text = "Timeout period for signature capture device."
     End Sub
-    Private Sub cboSigPad_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboSigPad_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboSigPad.GotFocus
         ssLabel.Text = "Signature pad to use."
     End Sub
     Private Sub cboSSEnabled_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboSSEnabled.GotFocus
@@ -760,7 +760,7 @@ Partial Public Class Form1
     Private Sub txtAuditorPort_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAuditorPort.GotFocus
         ssLabel.Text = "Port Auditor should listen on."
     End Sub
-    Private Sub txtComPort_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtComPort_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtComPort.GotFocus
         ssLabel.Text = "COM port of PIN Pad. Ex: COM1, COM6."
     End Sub
     Private Sub txtCustInqFilePath_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCustInqFilePath.GotFocus
@@ -817,7 +817,7 @@ Partial Public Class Form1
     Private Sub txtRxDesc_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRxDesc.GotFocus
         ssLabel.Text = "Item description prefix to Rx number."
     End Sub
-    Private Sub txtSigImage_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtSigImage_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSigImage.GotFocus
         ssLabel.Text = "Full path to signature image storage location."
     End Sub
     Private Sub txtSiteID_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSiteID.GotFocus
