@@ -762,6 +762,415 @@ Public Class SendCust_Response
 End Class
 
 ''' <summary>
+''' The reply to a charge submit: the account's balance after the charge, payment or credit, with
+''' a status and message. Check numBalanceSpecified before trusting numBalance.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://schemas.datacontract.org/2004/07/CashRegister")>  _
+Public Class SendCharge_Response
+    Inherits Object
+
+    Private numBalanceField As Double
+
+    Private numBalanceFieldSpecified As Boolean
+
+    Private sAccountField As String
+
+    Private sMessageField As String
+
+    Private sRowIDField As String
+
+    Private sStatusField As String
+
+    Public Property numBalance() As Double
+        Get
+            Return Me.numBalanceField
+        End Get
+        Set
+            Me.numBalanceField = value
+        End Set
+    End Property
+
+    <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+    Public Property numBalanceSpecified() As Boolean
+        Get
+            Return Me.numBalanceFieldSpecified
+        End Get
+        Set
+            Me.numBalanceFieldSpecified = value
+        End Set
+    End Property
+
+    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+    Public Property sAccount() As String
+        Get
+            Return Me.sAccountField
+        End Get
+        Set
+            Me.sAccountField = value
+        End Set
+    End Property
+
+    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+    Public Property sMessage() As String
+        Get
+            Return Me.sMessageField
+        End Get
+        Set
+            Me.sMessageField = value
+        End Set
+    End Property
+
+    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+    Public Property sRowID() As String
+        Get
+            Return Me.sRowIDField
+        End Get
+        Set
+            Me.sRowIDField = value
+        End Set
+    End Property
+
+    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+    Public Property sStatus() As String
+        Get
+            Return Me.sStatusField
+        End Get
+        Set
+            Me.sStatusField = value
+        End Set
+    End Property
+End Class
+
+''' <summary>
+''' The outgoing customer record. An empty sCustAcctNum asks the service for a new account
+''' number; the reply echoes the names and numbers it stored.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://schemas.datacontract.org/2004/07/CashRegister")>  _
+Public Class SendCust
+    Inherits Object
+
+    Private sCustAcctNumField As String
+
+    Private sFirstNameField As String
+
+    Private sLastNameField As String
+
+    Private sMasterAccountField As String
+
+    Private sRowIDField As String
+
+    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+    Public Property sCustAcctNum() As String
+        Get
+            Return Me.sCustAcctNumField
+        End Get
+        Set
+            Me.sCustAcctNumField = value
+        End Set
+    End Property
+
+    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+    Public Property sFirstName() As String
+        Get
+            Return Me.sFirstNameField
+        End Get
+        Set
+            Me.sFirstNameField = value
+        End Set
+    End Property
+
+    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+    Public Property sLastName() As String
+        Get
+            Return Me.sLastNameField
+        End Get
+        Set
+            Me.sLastNameField = value
+        End Set
+    End Property
+
+    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+    Public Property sMasterAccount() As String
+        Get
+            Return Me.sMasterAccountField
+        End Get
+        Set
+            Me.sMasterAccountField = value
+        End Set
+    End Property
+
+    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+    Public Property sRowID() As String
+        Get
+            Return Me.sRowIDField
+        End Get
+        Set
+            Me.sRowIDField = value
+        End Set
+    End Property
+End Class
+
+''' <summary>
+''' The outgoing charge against an account. eChargeType and numAmount are only sent when their
+''' Specified flags are True.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.0.30319.1"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://schemas.datacontract.org/2004/07/CashRegister")>  _
+Public Class SendCharge
+    Inherits Object
+
+    Private eChargeTypeField As ChargeType
+
+    Private eChargeTypeFieldSpecified As Boolean
+
+    Private numAmountField As Double
+
+    Private numAmountFieldSpecified As Boolean
+
+    Private sAccountField As String
+
+    Private sMasterAccountField As String
+
+    Private sRowIDField As String
+
+    Public Property eChargeType() As ChargeType
+        Get
+            Return Me.eChargeTypeField
+        End Get
+        Set
+            Me.eChargeTypeField = value
+        End Set
+    End Property
+
+    <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+    Public Property eChargeTypeSpecified() As Boolean
+        Get
+            Return Me.eChargeTypeFieldSpecified
+        End Get
+        Set
+            Me.eChargeTypeFieldSpecified = value
+        End Set
+    End Property
+
+    Public Property numAmount() As Double
+        Get
+            Return Me.numAmountField
+        End Get
+        Set
+            Me.numAmountField = value
+        End Set
+    End Property
+
+    <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+    Public Property numAmountSpecified() As Boolean
+        Get
+            Return Me.numAmountFieldSpecified
+        End Get
+        Set
+            Me.numAmountFieldSpecified = value
+        End Set
+    End Property
+
+    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+    Public Property sAccount() As String
+        Get
+            Return Me.sAccountField
+        End Get
+        Set
+            Me.sAccountField = value
+        End Set
+    End Property
+
+    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+    Public Property sMasterAccount() As String
+        Get
+            Return Me.sMasterAccountField
+        End Get
+        Set
+            Me.sMasterAccountField = value
+        End Set
+    End Property
+
+    <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+    Public Property sRowID() As String
+        Get
+            Return Me.sRowIDField
+        End Get
+        Set
+            Me.sRowIDField = value
+        End Set
+    End Property
+End Class
+
+''' <summary>
+''' The client of the Auditor web service: SOAP 1.1, document/literal, wrapped, in the
+''' http://tempuri.org/ namespace. No address is kept here: the caller sets Url first.
+''' Each XxxAsync call raises XxxCompleted when it ends; read e.Result there only when e.Error is
+''' Nothing and e.Cancelled is False.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Web.Services.WebServiceBindingAttribute(Name:="BasicHttpBinding_IAuditor", [Namespace]:="http://tempuri.org/")>  _
+Public Class Auditor
+    Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
+
+    Private DoWorkOperationCompleted As System.Threading.SendOrPostCallback
+
+    Private SubmitSendCustOperationCompleted As System.Threading.SendOrPostCallback
+
+    Private SubmitSendRxOperationCompleted As System.Threading.SendOrPostCallback
+
+    Private SubmitDeleteRxOperationCompleted As System.Threading.SendOrPostCallback
+
+    Private SubmitSendChargeOperationCompleted As System.Threading.SendOrPostCallback
+
+    Public Event DoWorkCompleted As DoWorkCompletedEventHandler
+
+    Public Event SubmitSendCustCompleted As SubmitSendCustCompletedEventHandler
+
+    Public Event SubmitSendRxCompleted As SubmitSendRxCompletedEventHandler
+
+    Public Event SubmitDeleteRxCompleted As SubmitDeleteRxCompletedEventHandler
+
+    Public Event SubmitSendChargeCompleted As SubmitSendChargeCompletedEventHandler
+
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/IAuditor/DoWork", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub DoWork()
+        Me.Invoke("DoWork", New Object(-1) {})
+    End Sub
+
+    Public Overloads Sub DoWorkAsync()
+        Me.DoWorkAsync(Nothing)
+    End Sub
+
+    Public Overloads Sub DoWorkAsync(ByVal userState As Object)
+        If (Me.DoWorkOperationCompleted Is Nothing) Then
+            Me.DoWorkOperationCompleted = AddressOf Me.OnDoWorkOperationCompleted
+        End If
+        Me.InvokeAsync("DoWork", New Object(-1) {}, Me.DoWorkOperationCompleted, userState)
+    End Sub
+
+    Private Sub OnDoWorkOperationCompleted(ByVal arg As Object)
+        If (Not (Me.DoWorkCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent DoWorkCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/IAuditor/SubmitSendCust", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function SubmitSendCust(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal oCust As SendCust) As <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> SendCust_Response
+        Dim results() As Object = Me.Invoke("SubmitSendCust", New Object() {oCust})
+        Return CType(results(0),SendCust_Response)
+    End Function
+
+    Public Overloads Sub SubmitSendCustAsync(ByVal oCust As SendCust)
+        Me.SubmitSendCustAsync(oCust, Nothing)
+    End Sub
+
+    Public Overloads Sub SubmitSendCustAsync(ByVal oCust As SendCust, ByVal userState As Object)
+        If (Me.SubmitSendCustOperationCompleted Is Nothing) Then
+            Me.SubmitSendCustOperationCompleted = AddressOf Me.OnSubmitSendCustOperationCompleted
+        End If
+        Me.InvokeAsync("SubmitSendCust", New Object() {oCust}, Me.SubmitSendCustOperationCompleted, userState)
+    End Sub
+
+    Private Sub OnSubmitSendCustOperationCompleted(ByVal arg As Object)
+        If (Not (Me.SubmitSendCustCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent SubmitSendCustCompleted(Me, New SubmitSendCustCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/IAuditor/SubmitSendRx", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function SubmitSendRx(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal oRx As SendRx) As <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> SendRx_Response
+        Dim results() As Object = Me.Invoke("SubmitSendRx", New Object() {oRx})
+        Return CType(results(0),SendRx_Response)
+    End Function
+
+    Public Overloads Sub SubmitSendRxAsync(ByVal oRx As SendRx)
+        Me.SubmitSendRxAsync(oRx, Nothing)
+    End Sub
+
+    Public Overloads Sub SubmitSendRxAsync(ByVal oRx As SendRx, ByVal userState As Object)
+        If (Me.SubmitSendRxOperationCompleted Is Nothing) Then
+            Me.SubmitSendRxOperationCompleted = AddressOf Me.OnSubmitSendRxOperationCompleted
+        End If
+        Me.InvokeAsync("SubmitSendRx", New Object() {oRx}, Me.SubmitSendRxOperationCompleted, userState)
+    End Sub
+
+    Private Sub OnSubmitSendRxOperationCompleted(ByVal arg As Object)
+        If (Not (Me.SubmitSendRxCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent SubmitSendRxCompleted(Me, New SubmitSendRxCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/IAuditor/SubmitDeleteRx", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function SubmitDeleteRx(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal oRx As SendRx) As <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> SendRx_Response
+        Dim results() As Object = Me.Invoke("SubmitDeleteRx", New Object() {oRx})
+        Return CType(results(0),SendRx_Response)
+    End Function
+
+    Public Overloads Sub SubmitDeleteRxAsync(ByVal oRx As SendRx)
+        Me.SubmitDeleteRxAsync(oRx, Nothing)
+    End Sub
+
+    Public Overloads Sub SubmitDeleteRxAsync(ByVal oRx As SendRx, ByVal userState As Object)
+        If (Me.SubmitDeleteRxOperationCompleted Is Nothing) Then
+            Me.SubmitDeleteRxOperationCompleted = AddressOf Me.OnSubmitDeleteRxOperationCompleted
+        End If
+        Me.InvokeAsync("SubmitDeleteRx", New Object() {oRx}, Me.SubmitDeleteRxOperationCompleted, userState)
+    End Sub
+
+    Private Sub OnSubmitDeleteRxOperationCompleted(ByVal arg As Object)
+        If (Not (Me.SubmitDeleteRxCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent SubmitDeleteRxCompleted(Me, New SubmitDeleteRxCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/IAuditor/SubmitSendCharge", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function SubmitSendCharge(<System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> ByVal oCharge As SendCharge) As <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)> SendCharge_Response
+        Dim results() As Object = Me.Invoke("SubmitSendCharge", New Object() {oCharge})
+        Return CType(results(0),SendCharge_Response)
+    End Function
+
+    Public Overloads Sub SubmitSendChargeAsync(ByVal oCharge As SendCharge)
+        Me.SubmitSendChargeAsync(oCharge, Nothing)
+    End Sub
+
+    Public Overloads Sub SubmitSendChargeAsync(ByVal oCharge As SendCharge, ByVal userState As Object)
+        If (Me.SubmitSendChargeOperationCompleted Is Nothing) Then
+            Me.SubmitSendChargeOperationCompleted = AddressOf Me.OnSubmitSendChargeOperationCompleted
+        End If
+        Me.InvokeAsync("SubmitSendCharge", New Object() {oCharge}, Me.SubmitSendChargeOperationCompleted, userState)
+    End Sub
+
+    Private Sub OnSubmitSendChargeOperationCompleted(ByVal arg As Object)
+        If (Not (Me.SubmitSendChargeCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent SubmitSendChargeCompleted(Me, New SubmitSendChargeCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+
+    Public Shadows Sub CancelAsync(ByVal userState As Object)
+        MyBase.CancelAsync(userState)
+    End Sub
+End Class
+
+''' <summary>
 ''' Completion callback for an operation with no return payload. It gets the plain
 ''' AsyncCompletedEventArgs, so only Error, Cancelled and UserState are available.
 ''' </summary>
