@@ -74,6 +74,7 @@ Public Class AuditorServer
             If result IsNot Nothing Then body.Add(Write(result, operation & "Result"))
             context.Response.StatusCode = 200
         Catch ex As Exception
+            ' A body fault carries a detail element; without one the client reads it as a header fault.
             body = New XElement(Soap + "Fault", New XElement("faultcode", "soap:Server"), New XElement("faultstring", ex.Message), New XElement("detail"))
             context.Response.StatusCode = 500
         End Try
