@@ -102,7 +102,7 @@ namespace dsiWrapper
 
         public string ProcessCanadianTransaction(string XMLCommand, short ProcessControl, string ClientServerPassword, string UserTraceData)
         {
-            return this.dsiClient.ProcessTransaction(XMLCommand, ProcessControl, ClientServerPassword, UserTraceData);
+            return this.dsiClient.ProcessCanadianTransaction(XMLCommand, ProcessControl, ClientServerPassword, UserTraceData);
         }
 
         public string ServerIPConfig(string HostList, short ProcessControl)

@@ -55,7 +55,9 @@ namespace dsiWrapper.Tests
             XElement reply = XElement.Parse(client.ProcessTransaction(Sale, 0, "", ""));
             Assert.Equal("Success", (string)reply.Element("CmdResponse").Element("CmdStatus"));
             Assert.Equal("Sale", (string)reply.Element("TranResponse").Element("TranCode"));
-            Assert.Equal("Success", (string)Reply(client.ProcessCanadianTransaction(Sale, 0, "", "")).Element("CmdStatus"));
+            XElement canadian = Reply(client.ProcessCanadianTransaction(Sale, 0, "", ""));
+            Assert.Equal("Success", (string)canadian.Element("CmdStatus"));
+            Assert.Equal("Canadian transaction processed by 127.0.0.1", (string)canadian.Element("TextResponse"));
             // Each wrapper owns its own control, so another instance has no server list.
             Assert.Equal("Error", (string)Reply(new dsi().ProcessTransaction(Sale, 0, "", "")).Element("CmdStatus"));
         }

@@ -71,10 +71,11 @@ Partial Public Class Form1
             Dim sRxdiscountValue As String
             ' RxDiscount is stored inverted: "0" shows as True and "1" as False.
             ' btnRxDiscount_Click writes the same inverted codes, so change both places together.
-            ' The stored string is compared to a number, so it goes through VB numeric conversion.
-            If _regtalk.DecryptAndReadRegEntry(rxDiscount) = 0 Then
+            ' A numeric string is compared to a number through VB numeric conversion. Empty or
+            ' other text is not converted and shows blank.
+            If IsNumeric(_regtalk.DecryptAndReadRegEntry(rxDiscount)) AndAlso _regtalk.DecryptAndReadRegEntry(rxDiscount) = 0 Then
                 sRxdiscountValue = "True"
-            ElseIf _regtalk.DecryptAndReadRegEntry(rxDiscount) = 1 Then
+            ElseIf IsNumeric(_regtalk.DecryptAndReadRegEntry(rxDiscount)) AndAlso _regtalk.DecryptAndReadRegEntry(rxDiscount) = 1 Then
                 sRxdiscountValue = "False"
             Else
                 sRxdiscountValue = String.Empty
@@ -85,9 +86,9 @@ Partial Public Class Form1
             Dim CustInqAcctLkupDetDisplayValue As String
             ' Unlike RxDiscount, this setting is not inverted: 1 shows as True and 0 as False. It
             ' must stay in step with Btn_CustInqAcctLkupDetDisplay_Click.
-            If _regtalk.DecryptAndReadRegEntry(custInqAcctLkupDetDisplay) = 1 Then
+            If IsNumeric(_regtalk.DecryptAndReadRegEntry(custInqAcctLkupDetDisplay)) AndAlso _regtalk.DecryptAndReadRegEntry(custInqAcctLkupDetDisplay) = 1 Then
                 CustInqAcctLkupDetDisplayValue = "True"
-            ElseIf _regtalk.DecryptAndReadRegEntry(custInqAcctLkupDetDisplay) = 0 Then
+            ElseIf IsNumeric(_regtalk.DecryptAndReadRegEntry(custInqAcctLkupDetDisplay)) AndAlso _regtalk.DecryptAndReadRegEntry(custInqAcctLkupDetDisplay) = 0 Then
                 CustInqAcctLkupDetDisplayValue = "False"
             Else
                 CustInqAcctLkupDetDisplayValue = String.Empty

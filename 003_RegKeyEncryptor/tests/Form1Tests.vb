@@ -8,7 +8,7 @@ Public Class Form1Tests
     Private form As Form1
 
     Private Sub ShowForm(ByVal admin As Boolean)
-        ' Form1_Load compares these two to numbers, so an empty store stops the load at them.
+        ' Codes that Form1_Load shows as True in both lists.
         Store.EncryptAndStoreRegEntry("RxNotDiscountable", "0")
         Store.EncryptAndStoreRegEntry("CustInqAcctLkupDetDisplay", "1")
         isAdmin = admin
@@ -16,6 +16,20 @@ Public Class Form1Tests
         form.Show()
         Application.DoEvents()
     End Sub
+
+    ''' <summary>
+    ''' Closes each box that opens over the form as soon as it is open, and keeps its caption.
+    ''' </summary>
+    Private Function BoxCloser(ByVal captions As List(Of String)) As Timer
+        Dim closer As New Timer With {.Interval = 50}
+        AddHandler closer.Tick, Sub()
+                                    For Each box In Application.OpenForms.Cast(Of Form).Where(Function(f) f IsNot form).ToList()
+                                        captions.Add(box.Text)
+                                        box.Close()
+                                    Next
+                                End Sub
+        Return closer
+    End Function
 
     <Fact>
     Public Sub AdminLoadShowsStoredValuesThroughTheMappingRules()
@@ -47,6 +61,28 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub EmptyOrTextYesNoCodesShowBlankAndTheLoadGoesOn()
+        Store.EncryptAndStoreRegEntry("CustInqAcctLkupDetDisplay", "yes")
+        Store.EncryptAndStoreRegEntry("LogPriorityLevel", "high")
+        Dim boxes As New List(Of String)
+        Dim closer = BoxCloser(boxes)
+        isAdmin = True
+        form = New Form1
+        closer.Start()
+        Try
+            form.Show()
+            Application.DoEvents()
+            Assert.Empty(boxes)
+            Assert.Equal("", form.cboRxDiscount.SelectedItem)
+            Assert.Equal("", form.CBox_CustInqAcctLkupDetDisplay.SelectedItem)
+            Assert.Equal("HIGH", form.cboLogLevel.SelectedItem)
+        Finally
+            closer.Stop()
+            form.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub NonAdminLoadRemovesCreditAndMethCheckTabs()
         ShowForm(False)
         Try
@@ -65,15 +101,9 @@ Public Class Form1Tests
         Store.EncryptAndStoreRegEntry("MercWSTimeout", "30")
         Store.EncryptAndStoreRegEntry("SSEnabled", "RNA")
         ShowForm(True)
-        Dim caption As String = Nothing
-        Dim closer As New Timer With {.Interval = 50}
+        Dim captions As New List(Of String)
         ' The "Settings have been saved" box is modal: close it as soon as it is open.
-        AddHandler closer.Tick, Sub()
-                                    For Each box In Application.OpenForms.Cast(Of Form).Where(Function(f) f IsNot form).ToList()
-                                        caption = box.Text
-                                        box.Close()
-                                    Next
-                                End Sub
+        Dim closer = BoxCloser(captions)
         Try
             Assert.Equal("RNA", form.cboSSEnabled.SelectedItem)
             form.cboRxDiscount.SelectedItem = "False"
@@ -91,7 +121,7 @@ Public Class Form1Tests
             form.Close()
         End Try
 
-        Assert.Equal("Registry Key Editor", caption)
+        Assert.Equal({"Registry Key Editor"}, captions)
         Assert.Equal("1", Store.DecryptAndReadRegEntry("RxNotDiscountable"))
         Assert.Equal("", Store.DecryptAndReadRegEntry("SSEnabled"))
         Assert.Equal("MAGTEK", Store.DecryptAndReadRegEntry("PINPadDevice"))

@@ -18,6 +18,8 @@ namespace DSICLIENTXLib
 
         string ProcessTransaction(string XMLCommand, short ProcessControl, string ClientServerPassword, string UserTraceData);
 
+        string ProcessCanadianTransaction(string XMLCommand, short ProcessControl, string ClientServerPassword, string UserTraceData);
+
         string ServerIPConfig(string HostList, short ProcessControl);
 
         string PingServer(string IpAddress, string IpPort, short ProcessControl);
@@ -48,6 +50,16 @@ namespace DSICLIENTXLib
 
         public string ProcessTransaction(string XMLCommand, short ProcessControl, string ClientServerPassword, string UserTraceData)
         {
+            return this.Process(XMLCommand, "Processed by ");
+        }
+
+        public string ProcessCanadianTransaction(string XMLCommand, short ProcessControl, string ClientServerPassword, string UserTraceData)
+        {
+            return this.Process(XMLCommand, "Canadian transaction processed by ");
+        }
+
+        private string Process(string XMLCommand, string processedBy)
+        {
             bool wasCancelled = this.cancelled;
             this.cancelled = false;
             XDocument command;
@@ -71,7 +83,7 @@ namespace DSICLIENTXLib
                 .Select(name => command.Descendants(name).FirstOrDefault())
                 .Where(element => element != null)
                 .ToArray();
-            return Reply(true, "Processed by " + this.servers[0], new XElement("TranResponse", echoed));
+            return Reply(true, processedBy + this.servers[0], new XElement("TranResponse", echoed));
         }
 
         public string ServerIPConfig(string HostList, short ProcessControl)
