@@ -69,13 +69,14 @@ Partial Public Class Form1
             ' 3/18/2012 INC0024234 -- NEED TO SHOW RXDISCOUNT CORRECTLY ON SCREEN
             ' ************************************************************************
             Dim sRxdiscountValue As String
+            Dim sRxdiscountStored As String = _regtalk.DecryptAndReadRegEntry(rxDiscount)
             ' RxDiscount is stored inverted: "0" shows as True and "1" as False.
             ' btnRxDiscount_Click writes the same inverted codes, so change both places together.
             ' A numeric string is compared to a number through VB numeric conversion. Empty or
             ' other text is not converted and shows blank.
-            If IsNumeric(_regtalk.DecryptAndReadRegEntry(rxDiscount)) AndAlso _regtalk.DecryptAndReadRegEntry(rxDiscount) = 0 Then
+            If IsNumeric(sRxdiscountStored) AndAlso sRxdiscountStored = 0 Then
                 sRxdiscountValue = "True"
-            ElseIf IsNumeric(_regtalk.DecryptAndReadRegEntry(rxDiscount)) AndAlso _regtalk.DecryptAndReadRegEntry(rxDiscount) = 1 Then
+            ElseIf IsNumeric(sRxdiscountStored) AndAlso sRxdiscountStored = 1 Then
                 sRxdiscountValue = "False"
             Else
                 sRxdiscountValue = String.Empty
@@ -84,11 +85,12 @@ Partial Public Class Form1
 
             ' 11/25/2013 SD9 INC0027000 - Read CustInqAcctLkupDetDisplay as TRUE or FALSE.
             Dim CustInqAcctLkupDetDisplayValue As String
+            Dim CustInqAcctLkupDetDisplayStored As String = _regtalk.DecryptAndReadRegEntry(custInqAcctLkupDetDisplay)
             ' Unlike RxDiscount, this setting is not inverted: 1 shows as True and 0 as False. It
             ' must stay in step with Btn_CustInqAcctLkupDetDisplay_Click.
-            If IsNumeric(_regtalk.DecryptAndReadRegEntry(custInqAcctLkupDetDisplay)) AndAlso _regtalk.DecryptAndReadRegEntry(custInqAcctLkupDetDisplay) = 1 Then
+            If IsNumeric(CustInqAcctLkupDetDisplayStored) AndAlso CustInqAcctLkupDetDisplayStored = 1 Then
                 CustInqAcctLkupDetDisplayValue = "True"
-            ElseIf IsNumeric(_regtalk.DecryptAndReadRegEntry(custInqAcctLkupDetDisplay)) AndAlso _regtalk.DecryptAndReadRegEntry(custInqAcctLkupDetDisplay) = 0 Then
+            ElseIf IsNumeric(CustInqAcctLkupDetDisplayStored) AndAlso CustInqAcctLkupDetDisplayStored = 0 Then
                 CustInqAcctLkupDetDisplayValue = "False"
             Else
                 CustInqAcctLkupDetDisplayValue = String.Empty
