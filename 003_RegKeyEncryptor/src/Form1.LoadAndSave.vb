@@ -146,20 +146,20 @@ Partial Public Class Form1
 
             ' 8/30/2014 INC0029666 - We have to fill the cboLogLevel if the log level value is anything
             ' other than LOW, MEDIUM, or HIGH.
-            Dim dLogLevel As String = _regtalk.DecryptAndReadRegEntry(logPriorityLevel) & ""
+            Dim sLogLevel As String = _regtalk.DecryptAndReadRegEntry(logPriorityLevel) & ""
             ' The value is upper-cased so "low" still selects "LOW". Any other level leaves the
             ' list blank. Saving without a choice then stores MEDIUM.
-            If dLogLevel.ToUpper = "LOW" Or dLogLevel.ToUpper = "MEDIUM" Or dLogLevel.ToUpper = "HIGH" Then
-                cboLogLevel.SelectedItem = dLogLevel.ToUpper
+            If sLogLevel.ToUpper = "LOW" Or sLogLevel.ToUpper = "MEDIUM" Or sLogLevel.ToUpper = "HIGH" Then
+                cboLogLevel.SelectedItem = sLogLevel.ToUpper
             Else
                 cboLogLevel.SelectedIndex = -1
             End If
 
             ' 07/24/2012 INC0018745 - Removed All == True
-            Dim sonVal = _regtalk.DecryptAndReadRegEntry(checkForUnsoldItems)
+            Dim sUnsoldVal = _regtalk.DecryptAndReadRegEntry(checkForUnsoldItems)
             ' Older values "TRUE" and "FALSE" map onto Self and None. Any other value, including
             ' empty, leaves the list unselected.
-            Select Case sonVal.ToUpper
+            Select Case sUnsoldVal.ToUpper
                 Case "TRUE", "SELF"
                     cboCheckUnsold.SelectedItem = "Self"
                 Case "SUBACCT"
@@ -169,22 +169,22 @@ Partial Public Class Form1
                 Case Else
                     cboCheckUnsold.SelectedIndex = -1
             End Select
-            Dim son1Val = _regtalk.DecryptAndReadRegEntry(checkForSuda)
+            Dim sSudaVal = _regtalk.DecryptAndReadRegEntry(checkForSuda)
             ' Only "true" (in any case) checks the box. Empty or any other text unchecks it, and
             ' the matching save writes "False".
-            If son1Val.ToUpper = "TRUE" Then
+            If sSudaVal.ToUpper = "TRUE" Then
                 chkSuda.Checked = True
             Else
                 chkSuda.Checked = False
             End If
-            Dim son2Val = _regtalk.DecryptAndReadRegEntry(checkForHIPPA)
-            If son2Val.ToUpper = "TRUE" Then
+            Dim sHipaaVal = _regtalk.DecryptAndReadRegEntry(checkForHIPPA)
+            If sHipaaVal.ToUpper = "TRUE" Then
                 chkHipaa.Checked = True
             Else
                 chkHipaa.Checked = False
             End If
-            Dim son3Val = _regtalk.DecryptAndReadRegEntry(checkForEZCaps)
-            If son3Val.ToUpper = "TRUE" Then
+            Dim sEZVal = _regtalk.DecryptAndReadRegEntry(checkForEZCaps)
+            If sEZVal.ToUpper = "TRUE" Then
                 chkEZCap.Checked = True
             Else
                 chkEZCap.Checked = False
@@ -205,8 +205,8 @@ Partial Public Class Form1
 
             ' CA301008 7/30/2010
             ' Begin Added changes for New PMS
-            Dim son4Val = _regtalk.DecryptAndReadRegEntry(suppressRxCheckout)
-            If son4Val.ToUpper = "TRUE" Then
+            Dim sSuppressRxVal = _regtalk.DecryptAndReadRegEntry(suppressRxCheckout)
+            If sSuppressRxVal.ToUpper = "TRUE" Then
                 chkSuppressRx.Checked = True
             Else
                 chkSuppressRx.Checked = False
@@ -218,7 +218,7 @@ Partial Public Class Form1
 
             ' Adding new reg entries for SpeedScript 6/11/2012
             Dim sSSEnabled As String = _regtalk.DecryptAndReadRegEntry(ssEnabled)
-            Dim sStoreName As String
+            Dim sStoredValue As String
             ' Legacy boolean values "True" and "False" both show as "SpeedScript". Any other
             ' non-empty value must match a list item to be selected.
             If sSSEnabled = "True" Or sSSEnabled = "False" Then
@@ -237,9 +237,9 @@ Partial Public Class Form1
             ' 6/11/2012 - SINCE THE ABOVE UPDATE WE NO LONGER CHECK FOR "FEATURE.CPA"
             ' FILE. WE WILL ONLY KEEP USING THE REGISTRY FOR THIS SETTING
             ' ******************************************************************************
-            sStoreName = _regtalk.DecryptAndReadRegEntry(acctEnabled)
-            If sStoreName = "True" Or sStoreName = "False" Then
-                cboPMSAcct.SelectedItem = sStoreName
+            sStoredValue = _regtalk.DecryptAndReadRegEntry(acctEnabled)
+            If sStoredValue = "True" Or sStoredValue = "False" Then
+                cboPMSAcct.SelectedItem = sStoredValue
             Else
                 ' Any value other than "True" or "False", including empty, is shown as "True".
                 ' Nothing is saved until the user saves, so the registry can still differ from the
@@ -254,9 +254,9 @@ Partial Public Class Form1
                 chkReturnCheck.Checked = False
             End If
 
-            sStoreName = _regtalk.DecryptAndReadRegEntry(showSubRx)
-            If sStoreName = "True" Or sStoreName = "False" Then
-                cboShowSubRx.SelectedItem = sStoreName
+            sStoredValue = _regtalk.DecryptAndReadRegEntry(showSubRx)
+            If sStoredValue = "True" Or sStoredValue = "False" Then
+                cboShowSubRx.SelectedItem = sStoredValue
             Else
                 cboShowSubRx.SelectedIndex = -1
             End If
@@ -268,9 +268,9 @@ Partial Public Class Form1
                 chkRequestSigAcct.Checked = False
             End If
 
-            sStoreName = _regtalk.DecryptAndReadRegEntry("AddCheckDigit")
-            If sStoreName = "True" Or sStoreName = "False" Then
-                cboCheckdigit.SelectedItem = sStoreName
+            sStoredValue = _regtalk.DecryptAndReadRegEntry("AddCheckDigit")
+            If sStoredValue = "True" Or sStoredValue = "False" Then
+                cboCheckdigit.SelectedItem = sStoredValue
             Else
                 cboCheckdigit.SelectedIndex = -1
             End If
@@ -278,15 +278,15 @@ Partial Public Class Form1
             ' **********************************************************************
             ' 6/15/2012 INC0018759 -- ADDED NEW REGISTRY SETTING TO DISPLAY ON SCREEN
             ' **********************************************************************
-            sStoreName = _regtalk.DecryptAndReadRegEntry("MessageFormat")
-            If sStoreName <> "" Then
-                cboMessageVersion.SelectedItem = sStoreName
+            sStoredValue = _regtalk.DecryptAndReadRegEntry("MessageFormat")
+            If sStoredValue <> "" Then
+                cboMessageVersion.SelectedItem = sStoredValue
             Else
                 cboMessageVersion.SelectedIndex = -1
             End If
             txtSigImage.Text = _regtalk.DecryptAndReadRegEntry("SignaturePath")
-            sStoreName = _regtalk.DecryptAndReadRegEntry("RxStoredAccount")
-            If sStoreName <> "" Then cboStoreRx.SelectedItem = sStoreName Else cboStoreRx.SelectedIndex = -1
+            sStoredValue = _regtalk.DecryptAndReadRegEntry("RxStoredAccount")
+            If sStoredValue <> "" Then cboStoreRx.SelectedItem = sStoredValue Else cboStoreRx.SelectedIndex = -1
             Dim sPreventDupeVal = _regtalk.DecryptAndReadRegEntry("PreventDuplicateItems")
             If sPreventDupeVal.ToUpper = "TRUE" Then
                 chkPreventDupe.Checked = True
@@ -334,9 +334,9 @@ Partial Public Class Form1
             End Try
 
             ' CAPAPPLHOSTPAY-3070: Check that the MethEnabled entry exists before filling the cboMethEnabled combo box.
-            Dim dMethEnabled As String = (_regtalk.DecryptAndReadRegEntry(methEnabled)) & ""
-            If dMethEnabled = "True" Or dMethEnabled = "False" Then
-                cboMethEnabled.SelectedItem = dMethEnabled
+            Dim sMethEnabled As String = (_regtalk.DecryptAndReadRegEntry(methEnabled)) & ""
+            If sMethEnabled = "True" Or sMethEnabled = "False" Then
+                cboMethEnabled.SelectedItem = sMethEnabled
             Else
                 cboMethEnabled.SelectedIndex = -1
             End If
