@@ -334,7 +334,7 @@ Partial Public Class Form1
             End Try
 
             ' CAPAPPLHOSTPAY-3070: Check that the MethEnabled entry exists before filling the cboMethEnabled combo box.
-            Dim sMethEnabled As String = (_regtalk.DecryptAndReadRegEntry(methEnabled)) & ""
+            Dim sMethEnabled As String = _regtalk.DecryptAndReadRegEntry(methEnabled) & ""
             If sMethEnabled = "True" Or sMethEnabled = "False" Then
                 cboMethEnabled.SelectedItem = sMethEnabled
             Else

@@ -392,10 +392,10 @@ Partial Public Class Form1
     End Sub
     Private Sub SavePOSSystem()
 
-        ' Appending "" turns a missing selection (Nothing) into an empty string, so CStr and the
-        ' Length check below cannot fail on it. With no selection nothing is written and the
-        ' stored POS system stays as it was.
-        Dim str As String = CStr(cboPOSSystem.SelectedItem & "")
+        ' Appending "" turns a missing selection (Nothing) into an empty string, so the Length
+        ' check below cannot fail on it. With no selection nothing is written and the stored POS
+        ' system stays as it was.
+        Dim str As String = cboPOSSystem.SelectedItem & ""
 
         If str.Length > 0 Then _regtalk.EncryptAndStoreRegEntry("POSSystem", str)
 
@@ -512,7 +512,7 @@ Partial Public Class Form1
 
         ' Same Nothing-to-empty step as SavePOSSystem. With no processor selected the registry
         ' value is left untouched rather than cleared.
-        Dim str As String = CStr(cboNLProcessor.SelectedItem & "")
+        Dim str As String = cboNLProcessor.SelectedItem & ""
 
         If str.Length > 0 Then _regtalk.EncryptAndStoreRegEntry(NLPayProcessor, str)
 
