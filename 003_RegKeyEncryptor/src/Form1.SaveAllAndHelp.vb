@@ -688,13 +688,13 @@ Partial Public Class Form1
     Private Sub cboCheckdigit_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboCheckdigit.GotFocus
         ssLabel.Text = "Add checkdigit to incoming ItemLookupCode?"
     End Sub
-    Private Sub cboCheckEZ_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkEZCap.GotFocus
+    Private Sub chkEZCap_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkEZCap.GotFocus
         ssLabel.Text = "Check customer for EZ-Cap requirement?"
     End Sub
-    Private Sub cboCheckHippa_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkHipaa.GotFocus
+    Private Sub chkHipaa_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkHipaa.GotFocus
         ssLabel.Text = "Check customer for HIPAA signature requirement?"
     End Sub
-    Private Sub cboCheckSuda_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkSuda.GotFocus
+    Private Sub chkSuda_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkSuda.GotFocus
         ssLabel.Text = "Request signature if transaction contains Pseudoephedra item?"
     End Sub
     Private Sub cboCheckUnsold_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboCheckUnsold.GotFocus
@@ -721,16 +721,16 @@ Partial Public Class Form1
     Private Sub cboPOSSystem_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboPOSSystem.GotFocus
         ssLabel.Text = "POS system installed?"
     End Sub
-    Private Sub cboRequestSig_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkRequestSig.GotFocus
+    Private Sub chkRequestSig_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkRequestSig.GotFocus
         ssLabel.Text = "Request signature on Rx purchase?"
     End Sub
-    Private Sub cboRequestSigAcct_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkRequestSigAcct.GotFocus
+    Private Sub chkRequestSigAcct_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkRequestSigAcct.GotFocus
         ssLabel.Text = "Request signature on account tender?"
     End Sub
-    Private Sub cboRequestSigCC_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkRequestSigCC.GotFocus
+    Private Sub chkRequestSigCC_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkRequestSigCC.GotFocus
         ssLabel.Text = "Request signature on credit card tender?"
     End Sub
-    Private Sub cboRxCheckOut_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkSuppressRx.GotFocus
+    Private Sub chkSuppressRx_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkSuppressRx.GotFocus
         ssLabel.Text = "Suppress the RxCheckedOut message?"
     End Sub
     Private Sub cboRxDiscount_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboRxDiscount.GotFocus
